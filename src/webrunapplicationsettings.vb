@@ -18,6 +18,30 @@ Public Class webrunapplicationsettings
     Dim w As System.IO.StreamWriter
     Dim r As System.IO.StreamReader
 
+    ''' <summary>
+    ''' Every new settings window reads bookmarks.txt back into ListBox1 and history.txt into
+    ''' ListBox2, where the files exist. Same Tab closes the window, so the next one is a new instance.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+
+        If File.Exists("bookmarks.txt") Then
+            r = New StreamReader("bookmarks.txt")
+            Do Until r.EndOfStream
+                ListBox1.Items.Add(r.ReadLine())
+            Loop
+            r.Close()
+        End If
+
+        If File.Exists("history.txt") Then
+            r = New StreamReader("history.txt")
+            Do Until r.EndOfStream
+                ListBox2.Items.Add(r.ReadLine())
+            Loop
+            r.Close()
+        End If
+    End Sub
+
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         If Not TextBoxX1.Text = Nothing Then
             ' once is a persisted setting, so a value from an earlier save decides the next step
