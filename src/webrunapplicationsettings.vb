@@ -9,9 +9,10 @@ Imports Awesomium.Windows.Forms
 Public Class webrunapplicationsettings
 
     ''' <summary>
-    ''' A separate MySettings instance. Each save path calls Save on both it and My.Settings.
+    ''' The same instance as My.Settings, so each save path that calls Save on both writes one set of
+    ''' values.
     ''' </summary>
-    Dim settings As New My.MySettings
+    Dim settings As My.MySettings = My.Settings
     ''' <summary>
     ''' One writer is reused for each file, and every use closes it before the next file is opened.
     ''' </summary>
@@ -186,15 +187,15 @@ Public Class webrunapplicationsettings
             Next
             w.Close()
 
-            GC.WaitForFullGCApproach()
-            GC.WaitForFullGCComplete()
             GC.WaitForPendingFinalizers()
             GC.Collect()
             My.Settings.Save()
             settings.Save()
 
             ' Settings are saved above so that the new instance started by Restart reads the reset
-            ' values.
+            ' values. Restart closes this form, so FormClosing is detached first: it would save the
+            ' radio buttons and firstrun2 = False over them.
+            RemoveHandler MyBase.FormClosing, AddressOf wbsettings_FormClosing
             Restart()
         End If
     End Sub
@@ -203,8 +204,6 @@ Public Class webrunapplicationsettings
     ''' Forces garbage collections and beeps when done. No setting or file is changed.
     ''' </summary>
     Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX4.Click
-        GC.WaitForFullGCApproach()
-        GC.WaitForFullGCComplete()
         GC.WaitForPendingFinalizers()
         GC.Collect(1)
         GC.Collect()
@@ -407,21 +406,18 @@ Public Class webrunapplicationsettings
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         My.Settings.google = RadioButton1.Checked
-        My.Settings.google = True
         settings.Save()
         My.Settings.Save()
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         My.Settings.bing = RadioButton2.Checked
-        My.Settings.bing = True
         settings.Save()
         My.Settings.Save()
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         My.Settings.yahoo = RadioButton3.Checked
-        My.Settings.yahoo = True
         settings.Save()
         My.Settings.Save()
     End Sub
@@ -706,18 +702,16 @@ Public Class webrunapplicationsettings
     End Sub
 
     ''' <summary>
-    ''' This runs when the button is unchecked as well as when it is checked. Whichever of
-    ''' RadioButton6 and RadioButton7 changes state last therefore sets both bookmark flags.
+    ''' This runs when the button is unchecked as well as when it is checked, and each handler sets
+    ''' only its own bookmark flag from its own state.
     ''' </summary>
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
-        My.Settings.openbookmarksinnewtab = True
-        My.Settings.openbookmarksinsamewindow = False
+        My.Settings.openbookmarksinnewtab = RadioButton6.Checked
         My.Settings.Save()
     End Sub
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
-        My.Settings.openbookmarksinsamewindow = True
-        My.Settings.openbookmarksinnewtab = False
+        My.Settings.openbookmarksinsamewindow = RadioButton7.Checked
         My.Settings.Save()
     End Sub
 
@@ -751,7 +745,6 @@ Public Class webrunapplicationsettings
 
     Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
         My.Settings.youtube = RadioButton8.Checked
-        My.Settings.youtube = True
         settings.Save()
         My.Settings.Save()
     End Sub
