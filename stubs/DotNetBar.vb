@@ -26,7 +26,7 @@ Namespace DevComponents.DotNetBar
     End Class
 
     ''' <summary>
-    ''' Gives a ButtonX an elliptical outline.
+    ''' Names the round outline of a ButtonX. The stand-in keeps the plain button outline.
     ''' </summary>
     Public Class EllipticalShapeDescriptor
     End Class
@@ -34,35 +34,9 @@ Namespace DevComponents.DotNetBar
     Public Class ButtonX
         Inherits Button
 
-        Private buttonShape As EllipticalShapeDescriptor
-
         Public Property ColorTable As eButtonColor
-        Public Property Style As eDotNetBarStyle
-
         Public Property Shape As EllipticalShapeDescriptor
-            Get
-                Return buttonShape
-            End Get
-            Set(ByVal value As EllipticalShapeDescriptor)
-                buttonShape = value
-                UpdateRegion()
-            End Set
-        End Property
-
-        Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
-            MyBase.OnSizeChanged(e)
-            UpdateRegion()
-        End Sub
-
-        Private Sub UpdateRegion()
-            If buttonShape Is Nothing Then
-                Region = Nothing
-            Else
-                Dim outline As New Drawing2D.GraphicsPath
-                outline.AddEllipse(ClientRectangle)
-                Region = New Region(outline)
-            End If
-        End Sub
+        Public Property Style As eDotNetBarStyle
     End Class
 
 End Namespace
@@ -131,8 +105,6 @@ Namespace DevComponents.DotNetBar.Validator
         End Sub
 
         Public Sub SetHighlightOnFocus(ByVal control As Control, ByVal highlight As Boolean)
-            RemoveHandler control.GotFocus, AddressOf MarkControl
-            RemoveHandler control.LostFocus, AddressOf UnmarkControl
             If highlight Then
                 AddHandler control.GotFocus, AddressOf MarkControl
                 AddHandler control.LostFocus, AddressOf UnmarkControl
