@@ -4,13 +4,13 @@ Public Class SettingsWindowTests
     Public Sub GeneralOkSavesTheHomePageWithThePrefixHidesAndEndsTheFirstRun()
         Start()
         Dim settingsWindow = Forms.webrunapplicationsettings
-        For Each typedAndSaved In {("example.com", "http://www.example.com"), ("http://www.site.org", "http://www.site.org"), ("", "")}
+        For Each typedAndSaved As (Typed As String, Saved As String) In {("example.com", "http://www.example.com"), ("http://www.site.org", "http://www.site.org"), ("", "")}
             settingsWindow.Show()
-            settingsWindow.TextBoxX1.Text = typedAndSaved.Item1
+            settingsWindow.TextBoxX1.Text = typedAndSaved.Typed
             settingsWindow.ButtonX2.PerformClick()
             Assert.False(settingsWindow.Visible)
             Settings.Reload()
-            Assert.Equal(typedAndSaved.Item2, Settings.homepage)
+            Assert.Equal(typedAndSaved.Saved, Settings.homepage)
             Assert.False(Settings.firstrun2)
         Next
     End Sub
@@ -113,18 +113,19 @@ Public Class SettingsWindowTests
     Public Sub RemoveTakesTheSelectedItemAndClearShowsThePlaceholder()
         Start()
         Dim settingsWindow = NewSettingsWindow()
-        For Each page In {(settingsWindow.TabPage2, settingsWindow.ListBox1, settingsWindow.ButtonX14, settingsWindow.ButtonX9, settingsWindow.Label7),
-                          (settingsWindow.TabPage3, settingsWindow.ListBox2, settingsWindow.ButtonX15, settingsWindow.ButtonX5, settingsWindow.Label8)}
-            settingsWindow.TabControl1.SelectedTab = page.Item1
-            page.Item2.Items.AddRange(New Object() {"http://a.example/", "http://b.example/", "http://c.example/"})
-            page.Item2.SelectedIndex = 1
-            page.Item3.PerformClick()
-            Assert.Equal(New Object() {"http://a.example/", "http://c.example/"}, page.Item2.Items.Cast(Of Object).ToArray())
+        For Each page As (Tab As TabPage, List As ListBox, RemoveButton As Button, ClearButton As Button, Placeholder As Label) In
+                {(settingsWindow.TabPage2, settingsWindow.ListBox1, settingsWindow.ButtonX14, settingsWindow.ButtonX9, settingsWindow.Label7),
+                 (settingsWindow.TabPage3, settingsWindow.ListBox2, settingsWindow.ButtonX15, settingsWindow.ButtonX5, settingsWindow.Label8)}
+            settingsWindow.TabControl1.SelectedTab = page.Tab
+            page.List.Items.AddRange(New Object() {"http://a.example/", "http://b.example/", "http://c.example/"})
+            page.List.SelectedIndex = 1
+            page.RemoveButton.PerformClick()
+            Assert.Equal(New Object() {"http://a.example/", "http://c.example/"}, page.List.Items.Cast(Of Object).ToArray())
 
-            Assert.True(WaitFor(Function() Not page.Item5.Visible))
-            page.Item4.PerformClick()
-            Assert.Equal(0, page.Item2.Items.Count)
-            Assert.True(page.Item5.Visible)
+            Assert.True(WaitFor(Function() Not page.Placeholder.Visible))
+            page.ClearButton.PerformClick()
+            Assert.Equal(0, page.List.Items.Count)
+            Assert.True(page.Placeholder.Visible)
         Next
         Assert.Equal("No bookmarks added!", settingsWindow.Label7.Text)
     End Sub
@@ -133,21 +134,22 @@ Public Class SettingsWindowTests
     Public Sub EachOkThatSavesTheListsWritesBothFilesOneItemALine()
         Start()
         Dim settingsWindow = NewSettingsWindow()
-        For Each pageAndButton In {(settingsWindow.TabPage2, settingsWindow.ButtonX12), (settingsWindow.TabPage3, settingsWindow.ButtonX11),
-                                   (settingsWindow.TabPage4, settingsWindow.ButtonX10), (settingsWindow.TabPage5, settingsWindow.ButtonX8),
-                                   (settingsWindow.TabPage6, settingsWindow.ButtonX13)}
+        For Each pageAndButton As (Tab As TabPage, OkButton As Button) In
+                {(settingsWindow.TabPage2, settingsWindow.ButtonX12), (settingsWindow.TabPage3, settingsWindow.ButtonX11),
+                 (settingsWindow.TabPage4, settingsWindow.ButtonX10), (settingsWindow.TabPage5, settingsWindow.ButtonX8),
+                 (settingsWindow.TabPage6, settingsWindow.ButtonX13)}
             File.Delete("history.txt")
             File.Delete("bookmarks.txt")
             settingsWindow.ListBox1.Items.Clear()
-            settingsWindow.ListBox1.Items.Add("http://mark.example/" & pageAndButton.Item2.Name)
+            settingsWindow.ListBox1.Items.Add("http://mark.example/" & pageAndButton.OkButton.Name)
             settingsWindow.ListBox2.Items.Clear()
             settingsWindow.ListBox2.Items.AddRange(New Object() {"http://one.example/", "http://two.example/"})
             settingsWindow.Show()
-            settingsWindow.TabControl1.SelectedTab = pageAndButton.Item1
-            pageAndButton.Item2.PerformClick()
+            settingsWindow.TabControl1.SelectedTab = pageAndButton.Tab
+            pageAndButton.OkButton.PerformClick()
 
             Assert.False(settingsWindow.Visible)
-            Assert.Equal(New String() {"http://mark.example/" & pageAndButton.Item2.Name}, File.ReadAllLines("bookmarks.txt"))
+            Assert.Equal(New String() {"http://mark.example/" & pageAndButton.OkButton.Name}, File.ReadAllLines("bookmarks.txt"))
             Assert.Equal(New String() {"http://one.example/", "http://two.example/"}, File.ReadAllLines("history.txt"))
         Next
     End Sub
