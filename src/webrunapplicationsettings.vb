@@ -9,10 +9,9 @@ Imports Awesomium.Windows.Forms
 Public Class webrunapplicationsettings
 
     ''' <summary>
-    ''' The same instance as My.Settings, so each save path that calls Save on both writes one set of
-    ''' values.
+    ''' A separate MySettings instance. Each save path calls Save on both it and My.Settings.
     ''' </summary>
-    Dim settings As My.MySettings = My.Settings
+    Dim settings As New My.MySettings
     ''' <summary>
     ''' One writer is reused for each file, and every use closes it before the next file is opened.
     ''' </summary>
