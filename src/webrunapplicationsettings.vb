@@ -44,13 +44,13 @@ Public Class webrunapplicationsettings
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         If Not TextBoxX1.Text = Nothing Then
-            ' once is a persisted setting, so a value from an earlier save decides the next step
-            ' when the text already has the prefix.
+            ' Text that already has a scheme, such as https:// or http:// without www., is kept as
+            ' typed. Any other text gets the prefix.
             If Not TextBoxX1.Text.Contains("http://www.") Then
                 My.Settings.once = False
             End If
 
-            If Not My.Settings.once Then
+            If Not My.Settings.once AndAlso Not TextBoxX1.Text.Contains("://") Then
                 TextBoxX1.Text = "http://www." & (TextBoxX1.Text)
                 My.Settings.once = True
             End If
@@ -221,7 +221,7 @@ Public Class webrunapplicationsettings
                 My.Settings.once = False
             End If
 
-            If Not My.Settings.once Then
+            If Not My.Settings.once AndAlso Not TextBoxX1.Text.Contains("://") Then
                 TextBoxX1.Text = "http://www." & (TextBoxX1.Text)
                 My.Settings.once = True
             End If
@@ -427,7 +427,7 @@ Public Class webrunapplicationsettings
                 My.Settings.once = False
             End If
 
-            If Not My.Settings.once Then
+            If Not My.Settings.once AndAlso Not TextBoxX1.Text.Contains("://") Then
                 TextBoxX1.Text = "http://www." & (TextBoxX1.Text)
                 My.Settings.once = True
             End If
@@ -482,7 +482,7 @@ Public Class webrunapplicationsettings
                 My.Settings.once = False
             End If
 
-            If Not My.Settings.once Then
+            If Not My.Settings.once AndAlso Not TextBoxX1.Text.Contains("://") Then
                 TextBoxX1.Text = "http://www." & (TextBoxX1.Text)
                 My.Settings.once = True
             End If
@@ -537,7 +537,7 @@ Public Class webrunapplicationsettings
                 My.Settings.once = False
             End If
 
-            If Not My.Settings.once Then
+            If Not My.Settings.once AndAlso Not TextBoxX1.Text.Contains("://") Then
                 TextBoxX1.Text = "http://www." & (TextBoxX1.Text)
                 My.Settings.once = True
             End If
@@ -651,7 +651,7 @@ Public Class webrunapplicationsettings
                 My.Settings.once = False
             End If
 
-            If Not My.Settings.once Then
+            If Not My.Settings.once AndAlso Not TextBoxX1.Text.Contains("://") Then
                 TextBoxX1.Text = "http://www." & (TextBoxX1.Text)
                 My.Settings.once = True
             End If
@@ -1144,7 +1144,7 @@ Public Class webrunapplicationsettings
                 My.Settings.once = False
             End If
 
-            If Not My.Settings.once Then
+            If Not My.Settings.once AndAlso Not TextBoxX1.Text.Contains("://") Then
                 TextBoxX1.Text = "http://www." & (TextBoxX1.Text)
                 My.Settings.once = True
             End If

@@ -4,7 +4,7 @@ Public Class SettingsWindowTests
     Public Sub GeneralOkSavesTheHomePageWithThePrefixHidesAndEndsTheFirstRun()
         Start()
         Dim settingsWindow = Forms.webrunapplicationsettings
-        For Each typedAndSaved As (Typed As String, Saved As String) In {("example.com", "http://www.example.com"), ("http://www.site.org", "http://www.site.org"), ("", "")}
+        For Each typedAndSaved As (Typed As String, Saved As String) In {("example.com", "http://www.example.com"), ("https://example.net", "https://example.net"), ("http://www.site.org", "http://www.site.org"), ("", "")}
             settingsWindow.Show()
             settingsWindow.TextBoxX1.Text = typedAndSaved.Typed
             settingsWindow.ButtonX2.PerformClick()
@@ -185,6 +185,10 @@ Public Class SettingsWindowTests
         Assert.False(Settings.bing)
         Assert.True(Settings.youtube)
         Assert.True(NewSettingsWindow().RadioButton8.Checked)
+
+        Forms.webrunapplicationsettings.RadioButton1.Checked = True
+        Settings.Reload()
+        Assert.False(Settings.youtube)
     End Sub
 
     <Fact>
