@@ -1200,9 +1200,9 @@ Public Class webrunapplicationsettings
     Private Sub changewindowsize_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles changewindowsize.Tick
 
         If TabControl1.SelectedIndex = 5 Then
-            Size = New Point(551, 121)
+            Size = New Size(551, 121)
         Else
-            Size = New Point(551, 190)
+            Size = New Size(551, 190)
         End If
 
     End Sub
